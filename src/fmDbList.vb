@@ -5,10 +5,14 @@ Public Class fmDbList
     End Sub
 
     Private Sub fmDbList_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim list As List(Of String) = DatabaseNameList(BackupDbServer)
-        For Each item As String In list
-            Me.lstDbList.Items.Add(item)
-        Next
+        Try
+            Dim list As List(Of String) = DatabaseNameList(BackupDbServer)
+            For Each item As String In list
+                Me.lstDbList.Items.Add(item)
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "DB 접속 에러", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

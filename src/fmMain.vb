@@ -17,10 +17,15 @@ Public Class fmMain
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
         BackupServerInitSetting(Me.txtUserId.Text, Me.txtPassword.Text)
-        If DatabaseNameSearch(BackupDbServer, Me.txtDbName.Text) = False Then
-            MessageBox.Show("백업 DB를 찾을 수 없습니다.", "저장 에러", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        Try
+            If DatabaseNameSearch(BackupDbServer, Me.txtDbName.Text) = False Then
+                MessageBox.Show("백업 DB를 찾을 수 없습니다.", "저장 에러", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Exit Sub
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "DB 접속 에러", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Exit Sub
-        End If
+        End Try
         WriteIniValue("UserId", Me.txtUserId.Text)
         WriteIniValue("Password", New Simple3Des().Encoding(Me.txtPassword.Text))
         WriteIniValue("BackupDb", Me.txtDbName.Text)

@@ -42,7 +42,7 @@ Module modDbManager
             Next
 
         Catch ex As Exception
-
+            Throw
         Finally
             DatabaseNameList = backlt
         End Try
@@ -69,7 +69,7 @@ Module modDbManager
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 

@@ -31,9 +31,10 @@ Public Class DbBackupTests
     End Sub
 
     <Fact>
-    Sub WrongPasswordGivesEmptyList()
+    Sub WrongPasswordIsAnErrorNotAnEmptyListOrAMissingDb()
         BackupServerInitSetting(Login, "wrong")
-        Assert.Empty(DatabaseNameList(BackupDbServer))
+        Assert.ThrowsAny(Of Exception)(Function() DatabaseNameList(BackupDbServer))
+        Assert.ThrowsAny(Of Exception)(Function() DatabaseNameSearch(BackupDbServer, UserDb))
     End Sub
 
     <Fact>
