@@ -23,8 +23,8 @@ Partial Class fmDbList
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lstDbList = New System.Windows.Forms.ListBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnSelect = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'lstDbList
@@ -36,23 +36,23 @@ Partial Class fmDbList
         Me.lstDbList.Size = New System.Drawing.Size(224, 220)
         Me.lstDbList.TabIndex = 0
         '
-        'Button1
+        'btnSelect
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 249)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 26)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "선택"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnSelect.Location = New System.Drawing.Point(12, 249)
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(75, 26)
+        Me.btnSelect.TabIndex = 1
+        Me.btnSelect.Text = "선택"
+        Me.btnSelect.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnCancel
         '
-        Me.Button2.Location = New System.Drawing.Point(161, 249)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 26)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "취소"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCancel.Location = New System.Drawing.Point(161, 249)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 26)
+        Me.btnCancel.TabIndex = 2
+        Me.btnCancel.Text = "취소"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
         'fmDbList
         '
@@ -60,8 +60,8 @@ Partial Class fmDbList
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(248, 287)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnSelect)
         Me.Controls.Add(Me.lstDbList)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "fmDbList"
@@ -72,6 +72,6 @@ Partial Class fmDbList
 
     End Sub
     Friend WithEvents lstDbList As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnSelect As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 Public Class fmDbList
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
         Me.Dispose()
     End Sub
 
@@ -15,7 +15,7 @@ Public Class fmDbList
         End Try
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub btnSelect_Click(sender As System.Object, e As System.EventArgs) Handles btnSelect.Click
         ' SelectedIndex is -1 when nothing is picked, including when the server lists no
         ' databases.
         If Me.lstDbList.SelectedIndex < 0 Then

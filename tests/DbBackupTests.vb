@@ -68,9 +68,9 @@ Public Class DbBackupTests
                     timer.Stop()
                     If pick Then
                         dialog.lstDbList.SelectedItem = UserDb
-                        dialog.Button1.PerformClick()
+                        dialog.btnSelect.PerformClick()
                     Else
-                        dialog.Button2.PerformClick()
+                        dialog.btnCancel.PerformClick()
                     End If
                 End Sub
             timer.Start()
