@@ -36,7 +36,7 @@ Module modDbManager
                 ElseIf dbList(index).Name = "tempdb" Then
 
                 Else
-                    backlt.Add(dbList(index).Name.ToString)
+                    backlt.Add(dbList(index).Name)
                 End If
 
             Next
